@@ -64,20 +64,20 @@ Partial Friend Class SelectForm
 
                 ds.Relations.Add(gg)
 
-                JobGridView1.DataSource = JobBindingSource
                 JobBindingSource.DataSource = ds
                 JobBindingSource.DataMember = "Jobs"
+                JobGridView1.DataSource = JobBindingSource
 
-                VersionGridView.DataSource = VersionBindingSource
                 ' Binding to JobBindingSource through the relation makes the version grid show
                 ' only the versions of the current job row.
                 VersionBindingSource.DataSource = JobBindingSource
                 VersionBindingSource.DataMember = "Job2Version"
+                VersionGridView.DataSource = VersionBindingSource
 
                 JobGridView1.AutoResizeColumns()
                 JobGridView1.Columns("JobID").Width = 100
                 VersionGridView.AutoResizeColumns()
-                VersionGridView.Columns("jobID").Visible = False
+                VersionGridView.Columns("JobID").Visible = False
 
                 PrintDGV.ppvw.Width = 800
                 PrintDGV.ppvw.Height = 600
