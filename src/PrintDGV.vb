@@ -35,7 +35,7 @@ Friend Class PrintDGV
             Dim y As Single = area.Top
             e.Graphics.DrawString(title, bold, Brushes.Black, area.Left, y)
             y += lineHeight * 2
-            PrintLine(e.Graphics, cols, cols.Select(Function(c) c.HeaderText), bold, area.Left, y, lineHeight, scale)
+            PrintLine(e.Graphics, cols, Function(c) c.HeaderText, bold, area.Left, y, lineHeight, scale)
             y += lineHeight
             Do While rowIndex < dgv.Rows.Count
                 If y + lineHeight > area.Bottom Then
@@ -43,21 +43,19 @@ Friend Class PrintDGV
                     Exit Sub
                 End If
                 Dim row As DataGridViewRow = dgv.Rows(rowIndex)
-                PrintLine(e.Graphics, cols, cols.Select(Function(c) Convert.ToString(row.Cells(c.Index).Value)), font, area.Left, y, lineHeight, scale)
+                PrintLine(e.Graphics, cols, Function(c) Convert.ToString(row.Cells(c.Index).Value), font, area.Left, y, lineHeight, scale)
                 y += lineHeight
                 rowIndex += 1
             Loop
         End Using
     End Sub
 
-    Private Shared Sub PrintLine(ByVal g As Graphics, ByVal cols As List(Of DataGridViewColumn), ByVal texts As IEnumerable(Of String),
+    Private Shared Sub PrintLine(ByVal g As Graphics, ByVal cols As List(Of DataGridViewColumn), ByVal textOf As Func(Of DataGridViewColumn, String),
                                  ByVal font As Font, ByVal x As Single, ByVal y As Single, ByVal height As Single, ByVal scale As Single)
-        Dim i As Integer = 0
-        For Each text As String In texts
-            Dim width As Single = cols(i).Width * scale
-            g.DrawString(text, font, Brushes.Black, New RectangleF(x, y, width, height))
+        For Each col As DataGridViewColumn In cols
+            Dim width As Single = col.Width * scale
+            g.DrawString(textOf(col), font, Brushes.Black, New RectangleF(x, y, width, height))
             x += width
-            i += 1
         Next
     End Sub
 End Class
