@@ -22,8 +22,8 @@ Partial Friend Class SelectForm
 
         If Not DesignMode Then
 
-            ' The whole command-line tail is taken as the database path.
-            FileName = Command()
+            ' The whole command-line tail, less the quotes around a path with spaces, is the database path.
+            FileName = Command().Trim(""""c)
             If File.Exists(FileName) Then
 
                 DatabaseText.Text = FileName

@@ -55,14 +55,31 @@ Module Tests
             AddHandler selectForm.Shown, Sub() RunJobs(selectForm)
             Application.Run(selectForm)
             ' 2. A path that doesn't exist: the program, started on it, says so and ends.
-            Dim child As Process = Process.Start(New ProcessStartInfo("mono", """" & Assembly.GetExecutingAssembly().Location & """ /no/such/job.mdb") With {.UseShellExecute = False})
-            child.WaitForExit()
-            Check("a missing database aborts", child.ExitCode = 0)
+            Check("a missing database aborts", ExitCodeStartedOn("/no/such/job.mdb") = 0)
+            ' 2. A path with a space, passed in quotes: the program lists its jobs.
+            Dim spaced As String = Path.Combine(Path.GetTempPath(), "job db", "sample.db")
+            Directory.CreateDirectory(Path.GetDirectoryName(spaced))
+            File.Copy(Command(), spaced, True)
+            Check("a quoted path with a space opens", ExitCodeStartedOn("""" & spaced & """") = 0)
             Console.WriteLine(passed & " passed, " & failed & " failed")
             Return If(failed = 0, 0, 1)
         End If
+        ' Started by ExitCodeStartedOn: Mono's Command() keeps the quotes of a quoted path, so this
+        ' file-exists check leaves it to the program.
+        Dim listed As Boolean
+        AddHandler selectForm.Shown, Sub()
+                                         listed = selectForm.JobGridView1.Rows.Count = 2
+                                         selectForm.Close()
+                                     End Sub
         Dim message As String = MessageShownBy(Sub() Application.Run(selectForm))
+        If message Is Nothing Then Return If(listed, 0, 1)
         Return If(message.Contains("The database file /no/such/job.mdb does not exist. Aborting.") AndAlso selectForm.IsDisposed, 0, 1)
+    End Function
+
+    Private Function ExitCodeStartedOn(ByVal arguments As String) As Integer
+        Dim child As Process = Process.Start(New ProcessStartInfo("mono", """" & Assembly.GetExecutingAssembly().Location & """ " & arguments) With {.UseShellExecute = False})
+        child.WaitForExit()
+        Return child.ExitCode
     End Function
 
     Private Sub RunJobs(ByVal selectForm As SelectForm)
