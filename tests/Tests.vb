@@ -64,8 +64,8 @@ Module Tests
             Console.WriteLine(passed & " passed, " & failed & " failed")
             Return If(failed = 0, 0, 1)
         End If
-        ' Started by ExitCodeStartedOn: Mono's Command() keeps the quotes of a quoted path, so this
-        ' file-exists check leaves it to the program.
+        ' Started by ExitCodeStartedOn. Mono's Command() quotes a path with a space, so the
+        ' file-exists check above sends it here too.
         Dim listed As Boolean
         AddHandler selectForm.Shown, Sub()
                                          listed = selectForm.JobGridView1.Rows.Count = 2
