@@ -95,7 +95,7 @@ Partial Friend Class SelectForm
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenButt.Click
+    Private Sub OpenButt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenButt.Click
         ' Both grids need a selected row, so a job with no versions opens nothing.
         If JobGridView1.SelectedRows.Count = 0 OrElse VersionGridView.SelectedRows.Count = 0 Then
             Exit Sub
@@ -114,23 +114,23 @@ Partial Friend Class SelectForm
     End Sub
 
     Private Sub JobGridView1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles JobGridView1.DoubleClick
-        Call Button1_Click(sender, e)
+        Call OpenButt_Click(sender, e)
     End Sub
 
     Private Sub VersionGridView_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles VersionGridView.DoubleClick
-        Call Button1_Click(sender, e)
+        Call OpenButt_Click(sender, e)
     End Sub
 
     Private Sub JobGridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles JobGridView1.KeyDown
         If (e.KeyCode = Keys.Enter) Then
-            Call Button1_Click(sender, e)
+            Call OpenButt_Click(sender, e)
         End If
 
     End Sub
 
     Private Sub VersionGridView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles VersionGridView.KeyDown
         If (e.KeyCode = Keys.Enter) Then
-            Call Button1_Click(sender, e)
+            Call OpenButt_Click(sender, e)
         End If
     End Sub
 
