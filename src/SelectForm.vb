@@ -17,7 +17,7 @@ Partial Friend Class SelectForm
     Private Sub SelectForm_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Dim ds As New DataSet
         Dim cmd As String
-        Dim gg As System.Data.DataRelation
+        Dim job2Version As System.Data.DataRelation
 
 
         If Not DesignMode Then
@@ -57,12 +57,12 @@ Partial Friend Class SelectForm
 
                 ' The last argument creates constraints, so JobID must be unique in Jobs and every
                 ' version's JobID must exist in Jobs, or adding the relation throws.
-                gg = New System.Data.DataRelation("Job2Version",
+                job2Version = New System.Data.DataRelation("Job2Version",
                                                    ds.Tables("Jobs").Columns("JobID"),
                                                    ds.Tables("Versions").Columns("JobID"),
                                                    True)
 
-                ds.Relations.Add(gg)
+                ds.Relations.Add(job2Version)
 
                 JobBindingSource.DataSource = ds
                 JobBindingSource.DataMember = "Jobs"
