@@ -106,7 +106,7 @@ Partial Friend Class SelectForm
         VersionNo = VersionGridView.SelectedRows(0).Cells("VersionNo").Value
 
         ' For example, job "Pump" with version 3 gives "Job: Pump   Version: 3".
-        MainForm.Text = "Job: " & JobDescription & "   Version: " & CStr(VersionNo)
+        MainForm.Text = "Job: " & JobDescription & "   Version: " & VersionNo
 
         MainForm.Show()
         MainForm.Activate()
@@ -137,8 +137,7 @@ Partial Friend Class SelectForm
 
 
     Private Sub AboutCommand_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles AboutCommand.Click
-        Dim answer As Short
-        answer = MsgBox("Example Systems Ltd." & vbCrLf & "Report for PFC9000" & vbCrLf & "Version: 1.1.2", MsgBoxStyle.Information)
+        MsgBox("Example Systems Ltd." & vbCrLf & "Report for PFC9000" & vbCrLf & "Version: 1.1.2", MsgBoxStyle.Information)
     End Sub
 
     Private Sub Exit_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Exit_Renamed.Click
