@@ -54,9 +54,9 @@ Module Tests
         If File.Exists(Command()) Then
             AddHandler selectForm.Shown, Sub() RunJobs(selectForm)
             Application.Run(selectForm)
-            ' 2. A path that doesn't exist: the program, started on it, says so and ends.
+            ' A path that doesn't exist: the program, started on it, says so and ends.
             Check("a missing database aborts", ExitCodeStartedOn("/no/such/job.mdb") = 0)
-            ' 2. A path with a space, passed in quotes: the program lists its jobs.
+            ' A path with a space, passed in quotes: the program lists its jobs.
             Dim spaced As String = Path.Combine(Path.GetTempPath(), "job db", "sample.db")
             Directory.CreateDirectory(Path.GetDirectoryName(spaced))
             File.Copy(Command(), spaced, True)
@@ -84,15 +84,15 @@ Module Tests
 
     Private Sub RunJobs(ByVal selectForm As SelectForm)
         Try
-            ' 1. The select window lists jobs with JobID > 0, the current job's versions and the path.
+            ' The select window lists jobs with JobID > 0, the current job's versions and the path.
             Check("jobs listed", String.Join(",", From r As DataGridViewRow In selectForm.JobGridView1.Rows Select r.Cells("Description").Value) = "Pump House,Boiler Room")
             Check("versions of the current job", selectForm.VersionGridView.Rows.Count = 2 AndAlso Not selectForm.VersionGridView.Columns("JobID").Visible)
             Check("database path shown", selectForm.DatabaseText.Text = Command())
 
-            ' 6. About.
+            ' About.
             Check("about", MessageShownBy(AddressOf selectForm.AboutCommand.PerformClick).Contains("Example Systems Ltd." & vbCrLf & "Report for PFC9000" & vbCrLf & "Version: 1.1.2"))
 
-            ' 3. Open shows Input Messages of the chosen job version.
+            ' Open shows Input Messages of the chosen job version.
             selectForm.OpenButt.PerformClick()
             Dim report As MainForm = ReportFx2000.My.MyProject.Forms.MainForm
             Dim grid As DataGridView = report.DataGridView1
@@ -100,7 +100,7 @@ Module Tests
             Check("input messages first", report.TitleToolStripLabel.Text = "Input Messages" AndAlso grid.Rows.Count = 2)
             Check("device and process headers", grid.Columns("SYSDevTypes.Tag").HeaderText = "DevType" AndAlso grid.Columns("SYSProcTypes.Tag").HeaderText = "ProcessType")
 
-            ' 4. Each report button shows its table's rows for the job version, keys hidden.
+            ' Each report button shows its table's rows for the job version, keys hidden.
             Dim reports = {(report.DuplicateInputs, "Duplicate Inputs", 1), (report.DuplicateInputsOutputs, "Duplicate Input Outputs", 1),
                            (report.DuplicateOutputs, "Duplicate Outputs", 1), (report.InputMessages, "Input Messages", 2),
                            (report.IOCorr, "I/O Correlation", 2), (report.LEDGroups, "LED Groups", 2),
@@ -111,7 +111,7 @@ Module Tests
                       Not grid.Columns("JobID").Visible AndAlso Not grid.Columns("VersionNo").Visible)
             Next
 
-            ' 4. A query that fails shows its message, and the window stays: here an empty database.
+            ' A query that fails shows its message, and the window stays: here an empty database.
             FileName = Path.GetTempFileName()
             oleConn.ConnectionString = GetConnectStr()
             Check("failed query shows its message", MessageShownBy(AddressOf report.LEDGroups.PerformClick).Contains("LedGroups") AndAlso report.Visible)
@@ -119,7 +119,7 @@ Module Tests
             FileName = Command()
             oleConn.ConnectionString = GetConnectStr()
 
-            ' 7. Close closes the report window; Open shows it again, here on version 2.
+            ' Close closes the report window; Open shows it again, here on version 2.
             report.Close_Renamed.PerformClick()
             Check("close", report.IsDisposed)
             selectForm.VersionGridView.CurrentCell = selectForm.VersionGridView.Rows(1).Cells("VersionNo")
@@ -127,7 +127,7 @@ Module Tests
             report = ReportFx2000.My.MyProject.Forms.MainForm
             Check("open again", report.Visible AndAlso report.Text = "Job: Pump House   Version: 2" AndAlso report.DataGridView1.Rows.Count = 120)
 
-            ' 5. Print: the preview of the current report, its rows going on over further pages.
+            ' Print: the preview of the current report, its rows going on over further pages.
             Dim title As String = Nothing
             Dim pages As Integer
             WithModal(AddressOf report.PrintButt.PerformClick,
@@ -143,7 +143,7 @@ Module Tests
             Check("print title", title = "Job: Pump House   Version: 2  Table: Input Messages")
             Check("print pages", pages = 3)
 
-            ' 8. Exit closes both windows.
+            ' Exit closes both windows.
             selectForm.Exit_Renamed.PerformClick()
             Check("exit", selectForm.IsDisposed AndAlso report.IsDisposed)
         Catch ex As Exception
